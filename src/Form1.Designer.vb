@@ -25,6 +25,7 @@ Partial Class Form1
         Me.TextBox10 = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
         Me.TextBox11 = New System.Windows.Forms.TextBox
+        Me.Button1 = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'Label1
@@ -75,11 +76,21 @@ Partial Class Form1
         Me.TextBox11.Size = New System.Drawing.Size(400, 20)
         Me.TextBox11.TabIndex = 5
         '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(310, 90)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(150, 23)
+        Me.Button1.TabIndex = 6
+        Me.Button1.Text = "Full Eboot.pbp Preview"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(472, 96)
+        Me.ClientSize = New System.Drawing.Size(472, 125)
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.TextBox11)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.TextBox10)
@@ -98,4 +109,5 @@ Partial Class Form1
     Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

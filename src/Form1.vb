@@ -1,3 +1,6 @@
 Public Class Form1
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        PSP.Show()
+    End Sub
 End Class
