@@ -1,5 +1,3 @@
-Imports RS_GUI_PopStationMD.My.MyProject
-
 Public Class PreviewTests
     Implements IDisposable
 
