@@ -19,4 +19,13 @@ Public Class PSP
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' Releases the loaded images, so their files are free once the preview closes.
+    ''' </summary>
+    Private Sub PSP_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        For Each Box As PictureBox In New PictureBox() {PIC1, PIC0, ICON0}
+            If Box.Image IsNot Nothing Then Box.Image.Dispose()
+        Next
+    End Sub
 End Class
